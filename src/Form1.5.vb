@@ -623,5 +623,22 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub ButMonClear_Click(sender As Object, e As EventArgs) Handles ButMonClear.Click
+        RTBMon.Clear()
+    End Sub
+
+    Private Sub ButMonSave_Click(sender As Object, e As EventArgs) Handles ButMonSave.Click
+        ' The log is written as plain text; Cancel writes nothing.
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            IO.File.WriteAllText(SaveFileDialog1.FileName, RTBMon.Text)
+        End If
+    End Sub
+
+    Private Sub TabPageMon_Click(sender As Object, e As EventArgs) Handles TabPageMon.Click
+        ' As on arrival, the newest traffic scrolls into view.
+        RTBMon.SelectionStart = RTBMon.Text.Length
+        RTBMon.SelectionLength = 0
+        RTBMon.Focus()
+    End Sub
 
 End Class

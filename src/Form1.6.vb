@@ -39,6 +39,21 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub GW1000Wsk_Error(sender As Object, e As AxMSWinsockLib.DMSWinsockControlEvents_ErrorEvent) Handles GW1000Wsk.Error
+        ' A failed connect or a broken connection puts the form back in its disconnected state.
+        MsgBox(e.description)
+        GW1000Wsk.Close()
+        ButConnect.Text = "Connect"
+        Me.Cursor = Cursors.Default
+        ButRead.Enabled = False
+        ButWrite.Enabled = False
+    End Sub
+
+    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' The address saved at the last Connect.
+        TBIP.Text = My.Settings.IP
+    End Sub
+
 
     Private Sub TBGenFilter_TextChanged(sender As Object, e As EventArgs) Handles TBGenFilter.TextChanged
         ' Len counts characters and gives 0 for an empty box.

@@ -816,4 +816,15 @@ Partial Public Class Form1
         End Try
 
     End Sub
+
+    Private Sub ButWXIS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButWXIS.Click
+        Try
+            If GW1000Wsk.CtlState = MSWinsockLib.StateConstants.sckConnected Then
+                GW1000Wsk.SendData("#WX_IS_TEST" & TBPass.Text)
+            Else
+                MsgBox(MESSAGE_NET_NA)
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

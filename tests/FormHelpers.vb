@@ -71,6 +71,7 @@ Public MustInherit Class GatewayTest
     Protected ReadOnly Window As New Form1()
     ' The texts of the message boxes that the form has shown; each is closed as it opens.
     Protected ReadOnly Messages As New List(Of String)
+    Protected SaveAs As String
     Private WithEvents closer As New Timer With {.Interval = 50}
 
     Protected Sub New()
@@ -98,11 +99,18 @@ Public MustInherit Class GatewayTest
         WaitFor(Function() Ctl(Of Button)(Window, "ButWrite").Enabled OrElse Messages.Count > 0)
     End Sub
 
+    ' Closes each message box, and answers a Save dialog with SaveAs, or Cancel where it is Nothing.
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs) Handles closer.Tick
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not TypeOf f Is Form1).ToList()
-            Dim message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Messages.Add(CStr(message?.GetValue(box)))
-            box.Close()
+            Dim buttons = box.Controls.OfType(Of Button)()
+            If buttons.Any(Function(b) b.Text = "Save") Then
+                If SaveAs IsNot Nothing Then box.Controls.OfType(Of ComboBox)().Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = SaveAs
+                buttons.First(Function(b) b.Text = If(SaveAs Is Nothing, "Cancel", "Save")).PerformClick()
+            Else
+                Dim message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Messages.Add(CStr(message?.GetValue(box)))
+                box.Close()
+            End If
         Next
     End Sub
 
