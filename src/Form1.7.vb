@@ -20,6 +20,20 @@ Partial Public Class Form1
 
             End If
 
+            ' A new passcode is taken only with the current one right and the new one typed twice.
+            newPass = curPass
+            If TBGenPassNew.Text <> "" Then
+                If TBGenPassCurr.Text <> curPass Then
+                    MsgBox(MESSAGE_CHANGE_PASSCODE_1)
+                    Exit Sub
+                End If
+                If TBGenPassNew.Text <> TBGenPassAgn.Text Then
+                    MsgBox(MESSAGE_CHANGE_PASSCODE_2)
+                    Exit Sub
+                End If
+                newPass = TBGenPassNew.Text
+            End If
+
             ' Every byte not written below must stay 0, including the tail after short strings and
             ' all gaps. That is why the image is cleared first on each press.
             ReDim EEPROM(511)
@@ -685,10 +699,10 @@ Partial Public Class Form1
             '//Сохраняем пароль
 
             k = 496
-            ' curPass fills the last 16 bytes, 496..511. A longer value runs past index 511, and
-            ' the Catch runs before anything is sent.
-            For a = 1 To curPass.Length
-                EEPROM(k) = Asc(Mid(curPass, a, 1))
+            ' newPass, the new passcode or else curPass, fills the last 16 bytes, 496..511. A longer
+            ' value runs past index 511, and the Catch runs before anything is sent.
+            For a = 1 To newPass.Length
+                EEPROM(k) = Asc(Mid(newPass, a, 1))
                 k = k + 1
             Next
 
