@@ -99,6 +99,13 @@ Public MustInherit Class GatewayTest
         WaitFor(Function() Ctl(Of Button)(Window, "ButWrite").Enabled OrElse Messages.Count > 0)
     End Sub
 
+    ' The gateway has not restarted: it still answers a Read, and its image is as it was.
+    Protected Sub AssertNothingWasWritten()
+        Click(Window, "ButRead")
+        WaitFor(Function() Text("TBGenCallsign") = "N0CALL")
+        Assert.Equal(Sample(), IO.File.ReadAllBytes(ImageFile))
+    End Sub
+
     ' Closes each message box, and answers a Save dialog with SaveAs, or Cancel where it is Nothing.
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs) Handles closer.Tick
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not TypeOf f Is Form1).ToList()

@@ -57,10 +57,7 @@ Public Class WriteTests
         Ctl(Of TextBox)(Window, "TBBeaconLatDeg").Text = "91"
         Click(Window, "ButWrite")
         Assert.Equal({Window.MESSAGE_NET_INVIP, "err"}, Messages)
-        ' The gateway has not restarted: it still answers a Read, and its image is as it was.
-        Click(Window, "ButRead")
-        WaitFor(Function() Text("TBGenCallsign") = "N0CALL")
-        Assert.Equal(Sample(), IO.File.ReadAllBytes(ImageFile))
+        AssertNothingWasWritten()
     End Sub
 End Class
 

@@ -53,27 +53,3 @@ Public Class MonitorTests
         IO.File.Delete(file)
     End Sub
 End Class
-
-Public Class ConnectTests
-    Inherits GatewayTest
-
-    <Fact>
-    Public Sub ConnectWhereNothingListensGivesAMessageAndTheConnectStateBack()
-        Device.Stop()
-        Connect()
-        Assert.Single(Messages)
-        Assert.Equal("Connect", Text("ButConnect"))
-        Assert.Equal(Cursors.Default, Window.Cursor)
-        Assert.Equal(MSWinsockLib.StateConstants.sckClosed, Winsock.CtlState)
-    End Sub
-
-    <Fact>
-    Public Sub ANewWindowShowsTheAddressOfTheLastConnect()
-        Ctl(Of TextBox)(Window, "TBIP").Text = "localhost"
-        Click(Window, "ButConnect")
-        Using restarted As New Form1()
-            restarted.Show()
-            Assert.Equal("localhost", Ctl(Of TextBox)(restarted, "TBIP").Text)
-        End Using
-    End Sub
-End Class

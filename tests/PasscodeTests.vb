@@ -30,9 +30,6 @@ Public Class PasscodeTests
         TypePasscodes(Passcode, "87654321", "87654322")
         Click(Window, "ButWrite")
         Assert.Equal({Window.MESSAGE_CHANGE_PASSCODE_1, Window.MESSAGE_CHANGE_PASSCODE_2}, Messages)
-        ' The gateway has not restarted: it still answers a Read, and its image is as it was.
-        Click(Window, "ButRead")
-        WaitFor(Function() Text("TBGenCallsign") = "N0CALL")
-        Assert.Equal(Sample(), IO.File.ReadAllBytes(ImageFile))
+        AssertNothingWasWritten()
     End Sub
 End Class
