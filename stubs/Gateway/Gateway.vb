@@ -9,6 +9,7 @@ Imports System.Threading
 
 Public Class Gateway
     Public Const NoWeather As String = "c...s...g...t...r...p...h..b...."
+    Public Const PlainVoltage As String = "12.0V"
     Private Shared ReadOnly Latin1 As Text.Encoding = Text.Encoding.GetEncoding(28591)
     Private Shared ReadOnly Tests As String() = {"#GATE_RF_TEST", "#GATE_IS_TEST", "#WX_RF_TEST", "#WX_IS_TEST"}
 
@@ -17,7 +18,7 @@ Public Class Gateway
     Private ReadOnly voltage As String
     Private ReadOnly listener As New TcpListener(IPAddress.Loopback, 60000)
 
-    Public Sub New(imageFile As String, passcode As String, Optional weather As String = NoWeather, Optional voltage As String = "12.0V")
+    Public Sub New(imageFile As String, passcode As String, Optional weather As String = NoWeather, Optional voltage As String = PlainVoltage)
         Me.imageFile = imageFile
         Me.weather = weather
         Me.voltage = voltage
@@ -33,7 +34,7 @@ Public Class Gateway
             Console.Error.WriteLine("usage: Gateway IMAGEFILE PASSCODE [WEATHER] [VOLTAGE]")
             Environment.Exit(2)
         End If
-        Dim device As New Gateway(args(0), args(1), If(args.Length > 2, args(2), NoWeather), If(args.Length > 3, args(3), "12.0V"))
+        Dim device As New Gateway(args(0), args(1), If(args.Length > 2, args(2), NoWeather), If(args.Length > 3, args(3), PlainVoltage))
         device.Start()
         Console.WriteLine("gateway stand-in listening on 127.0.0.1:60000")
         Thread.Sleep(Timeout.Infinite)
