@@ -25,6 +25,8 @@ Partial Public Class Form1
         LabStatusWXPresVal.Text = " - - "
         LabStatusWXHumVal.Text = " - - "
         LabStatusWXTempVal.Text = " - - "
+        ' The rest of a reply that was cut off is not joined to the next one.
+        RxPending = False
 
         TBBeaconLatMin.Clear()
         TBBeaconLatSec.Clear()

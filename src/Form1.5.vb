@@ -2,7 +2,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each arrival is treated as one complete reply and sorted by its first six characters:
+    ''' Each arrival is treated as one complete reply, except that a "#HELLO" reply is gathered
+    ''' over as many arrivals as it takes. A reply is sorted by its first six characters:
     ''' "#HELLO" carries the settings dump plus status, "#ERRPA" a rejected passcode, and anything
     ''' else is monitor traffic. Any exception while parsing ends in the single message box in the
     ''' Catch.
@@ -24,11 +25,17 @@ Partial Public Class Form1
             SSecond = "0"
 
             'utworzenie tablicy RX jeszcze raz i wypelnienie jej odebranymi danymi
+            ' A "#HELLO" reply may come in several arrivals: while RxPending, RX holds its start
+            ' (all but the last element) and this arrival is added after it.
             RxDataCount = GW1000Wsk.BytesReceived
+            Dim RxPart(RxDataCount - 1) As Byte
+            GW1000Wsk.GetData(RxPart)
+            Adr = If(RxPending, UBound(RX), 0)
             ' ReDim takes an upper bound, so RX gets RxDataCount + 1 elements and the last one
             ' stays zero.
-            ReDim RX(RxDataCount)
-            GW1000Wsk.GetData(RX)
+            RxDataCount += Adr
+            If RxPending Then ReDim Preserve RX(RxDataCount) Else ReDim RX(RxDataCount)
+            RxPart.CopyTo(RX, Adr)
 
             'ODBIOR POCZATKU ODPOWIEDZI
             NewWord = ""
@@ -38,7 +45,9 @@ Partial Public Class Form1
 
             If NewWord = "#HELLO" Then
                 ' A "#HELLO" packet holds 6 header bytes, then 512 EEPROM bytes at RX(6)..RX(517),
-                ' then status text from RX(518).
+                ' then status text from RX(518): six lines, so it is whole at the sixth CRLF.
+                RxPending = RxDataCount < 518 OrElse UBound(Split(System.Text.Encoding.ASCII.GetString(RX, 518, RxDataCount - 518), vbCrLf)) < 6
+                If RxPending Then Exit Sub
                 Adr = 6
 
                 'wczytanie eprom

@@ -166,6 +166,8 @@ Partial Public Class Form1
     ''' </summary>
     Dim TX_BUF() As Byte
     Dim RX() As Byte
+    ' True while RX holds the start of a "#HELLO" reply whose status lines are still to come.
+    Dim RxPending As Boolean
     Dim STATUS() As Byte
 
     ''' <summary>

@@ -20,6 +20,15 @@ Public Class ReadTests
     End Sub
 
     <Fact>
+    Public Sub AReplyInPartsIsReadWhole()
+        ' The parts end inside the image and inside the status lines.
+        Device.Segment = 260
+        Connect()
+        Assert.Equal({"N0CALL", "12.0V", ""}, {Text("TBGenCallsign"), Text("LabStatusVolVal"), Text("RTBMon")})
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
     Public Sub AWrongPasscodeGivesAMessageAndFillsNothing()
         Connect("87654321")
         Assert.Equal({Window.MESSAGE_WRONG_PASSCODE}, Messages)

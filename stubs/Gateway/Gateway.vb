@@ -17,6 +17,8 @@ Public Class Gateway
     Private ReadOnly weather As String
     Private ReadOnly voltage As String
     Private ReadOnly listener As New TcpListener(IPAddress.Loopback, 60000)
+    ' Where a test sets it, each answer goes out in pieces of this many bytes, a moment apart.
+    Public Property Segment As Integer
 
     Public Sub New(imageFile As String, passcode As String, Optional weather As String = NoWeather, Optional voltage As String = PlainVoltage)
         Me.imageFile = imageFile
@@ -77,7 +79,12 @@ Public Class Gateway
                     Dim answer = Reply(packet)
                     packet = ""
                     If answer Is Nothing Then Exit Do
-                    If answer <> "" Then stream.Write(Latin1.GetBytes(answer), 0, answer.Length)
+                    Dim bytes = Latin1.GetBytes(answer)
+                    Dim size = If(Segment = 0, Math.Max(bytes.Length, 1), Segment)
+                    For at = 0 To bytes.Length - 1 Step size
+                        If at > 0 Then Thread.Sleep(100)
+                        stream.Write(bytes, at, Math.Min(size, bytes.Length - at))
+                    Next
                 Loop
             Catch ex As IOException
                 ' The tool has gone.
