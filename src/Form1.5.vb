@@ -228,7 +228,7 @@ Partial Public Class Form1
                 ' Latitude is stored as text like "5213.45N". "5213" splits into degree "52" and
                 ' minute "13", and "45N" gives the two-digit second "45" and hemisphere "N". A
                 ' three-digit prefix gives a one-digit degree. With no dot, or a dot first, the
-                ' parts keep their "0" defaults.
+                ' parts keep their "0" defaults, which are set again before each later position.
                 For Adr = &H90 To &H98
                     If EEPROM(Adr) = 0 Then Exit For
                     FindWord = FindWord + Chr(EEPROM(Adr))
@@ -255,6 +255,9 @@ Partial Public Class Form1
                 TBBeaconLatMin.Text = SMinute
                 TBBeaconLatSec.Text = SSecond
 
+                SDegree = "0"
+                SMinute = "0"
+                SSecond = "0"
                 FindWord = ""
                 ' Longitude allows up to 10 characters with up to three degree digits: "02101.23E"
                 ' gives "021", "01", "23", "E".
@@ -322,6 +325,9 @@ Partial Public Class Form1
                 Adr = &H108
                 WXType1 = Chr(EEPROM(Adr))
 
+                SDegree = "0"
+                SMinute = "0"
+                SSecond = "0"
                 FindWord = ""
                 For Adr = &H110 To &H118
                     If EEPROM(Adr) = 0 Then Exit For
@@ -350,6 +356,9 @@ Partial Public Class Form1
                 Adr = &H109
                 WXClust1 = Chr(EEPROM(Adr))
 
+                SDegree = "0"
+                SMinute = "0"
+                SSecond = "0"
                 FindWord = ""
                 For Adr = &H120 To &H129
                     If EEPROM(Adr) = 0 Then Exit For
