@@ -80,6 +80,7 @@ Partial Public Class Form1
                 MsgBox(MESSAGE_NET_NA)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -92,6 +93,7 @@ Partial Public Class Form1
                 MsgBox(MESSAGE_NET_NA)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -786,13 +786,14 @@ Partial Public Class Form1
 
             If GW1000Wsk.CtlState = MSWinsockLib.StateConstants.sckConnected Then
                 ' Command and password are sent as one string with no separator, e.g.
-                ' "#GATE_RF_TEST12345678". Errors are ignored without a message.
+                ' "#GATE_RF_TEST12345678".
                 GW1000Wsk.SendData("#GATE_RF_TEST" & TBPass.Text)
             Else
                 MsgBox(MESSAGE_NET_NA)
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -811,7 +812,7 @@ Partial Public Class Form1
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -827,6 +828,7 @@ Partial Public Class Form1
                 MsgBox(MESSAGE_NET_NA)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -839,6 +841,7 @@ Partial Public Class Form1
                 MsgBox(MESSAGE_NET_NA)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
