@@ -237,8 +237,8 @@ Partial Public Class Form1
                 If Adr > 1 Then
                     FindLetter = Mid(FindWord, 1, Adr - 1)
                     NewWord = Mid(FindWord, Adr + 1)
-                    ' At least three characters must follow the dot. Fewer raises into the Catch,
-                    ' and the later fields stay unfilled.
+                    ' At least two characters must follow the dot. Fewer raises into the Catch,
+                    ' and the later fields stay unfilled. With no third, the hemisphere is blank.
                     SSecond = NewWord.Substring(0, 2)
                     If FindLetter.Length > 3 Then
                         SDegree = FindLetter.Substring(0, 2)
@@ -249,7 +249,7 @@ Partial Public Class Form1
                             SMinute = FindLetter.Substring(1)
                         End If
                     End If
-                    CBBeaconLat.Text = NewWord.Substring(2, 1)
+                    CBBeaconLat.Text = Mid(NewWord, 3, 1)
                 End If
                 TBBeaconLatDeg.Text = SDegree
                 TBBeaconLatMin.Text = SMinute
@@ -284,7 +284,7 @@ Partial Public Class Form1
                             End If
                         End If
                     End If
-                    CBBeaconLon.Text = NewWord.Substring(2, 1)
+                    CBBeaconLon.Text = Mid(NewWord, 3, 1)
                 End If
                 TBBeaconLonDeg.Text = SDegree
                 TBBeaconLonMin.Text = SMinute
@@ -347,7 +347,7 @@ Partial Public Class Form1
                             SMinute = FindLetter.Substring(1)
                         End If
                     End If
-                    CBWXLat.Text = NewWord.Substring(2, 1)
+                    CBWXLat.Text = Mid(NewWord, 3, 1)
                 End If
                 TBWXLatDeg.Text = SDegree
                 TBWXLatMin.Text = SMinute
@@ -383,7 +383,7 @@ Partial Public Class Form1
                             End If
                         End If
                     End If
-                    CBWXLon.Text = NewWord.Substring(2, 1)
+                    CBWXLon.Text = Mid(NewWord, 3, 1)
                 End If
                 TBWXLonDeg.Text = SDegree
                 TBWXLonMin.Text = SMinute

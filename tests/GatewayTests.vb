@@ -58,6 +58,19 @@ Public Class WriteTests
     End Sub
 
     <Fact>
+    Public Sub APositionWrittenWithoutItsHemisphereReadsBack()
+        Connect()
+        Ctl(Of ComboBox)(Window, "CBBeaconLon").Text = ""
+        Click(Window, "ButWrite")
+        WaitFor(Function() Text("ButConnect") = "Connect")
+        WaitFor(Function() Not IO.File.ReadAllBytes(ImageFile).SequenceEqual(Sample()))
+        Messages.Clear()
+        Connect()
+        Assert.Empty(Messages)
+        Assert.Equal({"021", "01", "23", ""}, {Text("TBBeaconLonDeg"), Text("TBBeaconLonMin"), Text("TBBeaconLonSec"), Text("CBBeaconLon")})
+    End Sub
+
+    <Fact>
     Public Sub WriteSendsNothingWithoutAnIpOrWithALatitudeAbove90()
         Connect()
         Ctl(Of TextBox)(Window, "TBGenIP1").Text = ""
