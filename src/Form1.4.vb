@@ -182,7 +182,7 @@ Partial Public Class Form1
     ''' clear-then-greet steps as the Read button. No separate Read press is needed after
     ''' connecting.
     ''' </summary>
-    Private Sub AxWinsock1_ConnectEvent( _
+    Private Sub GW1000Wsk_ConnectEvent( _
     ByVal sender As System.Object, _
     ByVal e As System.EventArgs) _
     Handles GW1000Wsk.ConnectEvent

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' else is monitor traffic. Any exception while parsing ends in the single message box in the
     ''' Catch.
     ''' </summary>
-    Private Sub AxWinsock1_DataArrival(ByVal sender As System.Object, ByVal e As AxMSWinsockLib.DMSWinsockControlEvents_DataArrivalEvent) Handles GW1000Wsk.DataArrival
+    Private Sub GW1000Wsk_DataArrival(ByVal sender As System.Object, ByVal e As AxMSWinsockLib.DMSWinsockControlEvents_DataArrivalEvent) Handles GW1000Wsk.DataArrival
         Dim ByteHi, ByteLo As Integer
         Dim FindWord, FindLetter As String
         Dim NewWord As String

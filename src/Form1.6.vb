@@ -60,11 +60,11 @@ Partial Public Class Form1
         LabGenCntVal.Text = Len(TBGenFilter.Text)
     End Sub
 
-    Private Sub TextBox13_TextChanged(sender As Object, e As EventArgs) Handles TBBeaconComment.TextChanged
+    Private Sub TBBeaconComment_TextChanged(sender As Object, e As EventArgs) Handles TBBeaconComment.TextChanged
         LabBeaconCnt.Text = Len(TBBeaconComment.Text)
     End Sub
 
-    Private Sub TextBox44_TextChanged(sender As Object, e As EventArgs) Handles TBWXComment.TextChanged
+    Private Sub TBWXComment_TextChanged(sender As Object, e As EventArgs) Handles TBWXComment.TextChanged
         LabWXCnt.Text = Len(TBWXComment.Text)
     End Sub
 

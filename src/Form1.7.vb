@@ -781,7 +781,7 @@ Partial Public Class Form1
 
     '//Тест РЧ передатчика
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButBeaconRF.Click
+    Private Sub ButBeaconRF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButBeaconRF.Click
         Try
 
             If GW1000Wsk.CtlState = MSWinsockLib.StateConstants.sckConnected Then
@@ -798,7 +798,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButBeaconIS.Click
+    Private Sub ButBeaconIS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButBeaconIS.Click
         Try
             If GW1000Wsk.CtlState = MSWinsockLib.StateConstants.sckConnected Then
 
@@ -816,7 +816,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButWXRF.Click
+    Private Sub ButWXRF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButWXRF.Click
 
         Try
             If GW1000Wsk.CtlState = MSWinsockLib.StateConstants.sckConnected Then
