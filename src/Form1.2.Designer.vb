@@ -30,9 +30,9 @@ Partial Class Form1
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents TabPageGeneral As System.Windows.Forms.TabPage
     Friend WithEvents GBGenISIP As System.Windows.Forms.GroupBox
-    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
-    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxGenISIPRestart As System.Windows.Forms.CheckBox
+    Friend WithEvents RBGenISIPServerA As System.Windows.Forms.RadioButton
+    Friend WithEvents RBGenISIPPolling As System.Windows.Forms.RadioButton
     Friend WithEvents LabelGenISIPC As System.Windows.Forms.Label
     Friend WithEvents LabelGenISIPB As System.Windows.Forms.Label
     Friend WithEvents TBGenISIPA2 As System.Windows.Forms.TextBox

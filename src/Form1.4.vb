@@ -81,9 +81,9 @@ Partial Public Class Form1
         ' Radio pairs are reset with both buttons off, so no choice is selected until a read picks
         ' one. A pair that is still blank after a read shows the gateway never set it.
         CheckBoxIgateISRF.Checked = False
-        RadioButton7.Checked = False
-        RadioButton6.Checked = False
-        CheckBox15.Checked = False
+        RBGenISIPServerA.Checked = False
+        RBGenISIPPolling.Checked = False
+        CheckBoxGenISIPRestart.Checked = False
         CheckBoxIgateRFIS.Checked = False
 
         TBBeaconSSID.Clear()
@@ -121,7 +121,7 @@ Partial Public Class Form1
         TBDigiPath2.Text = ""
         CheckBoxDigiGW.Checked = False
         CheckBoxDigiTXFree.Checked = False
-        CheckBox2.Checked = False
+        CheckBoxDigiSQLFree.Checked = False
         CheckBoxWXLCD.Checked = False
         CheckBoxDigiLCD.Checked = False
 

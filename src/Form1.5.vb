@@ -183,16 +183,16 @@ Partial Public Class Form1
 
                 Adr = &H2F
                 If EEPROM(Adr) = 0 Then
-                    RadioButton6.Select()
+                    RBGenISIPPolling.Select()
                 Else
-                    RadioButton7.Select()
+                    RBGenISIPServerA.Select()
                 End If
 
                 Adr = &H30
                 If EEPROM(Adr) = 0 Then
-                    CheckBox15.Checked = False
+                    CheckBoxGenISIPRestart.Checked = False
                 Else
-                    CheckBox15.Checked = True
+                    CheckBoxGenISIPRestart.Checked = True
                 End If
 
                 Adr = &H87
@@ -442,9 +442,9 @@ Partial Public Class Form1
                 Adr = &H18A
                 FindWord = EEPROM(Adr)
                 If FindWord = 0 Then
-                    CheckBox2.Checked = False
+                    CheckBoxDigiSQLFree.Checked = False
                 Else
-                    CheckBox2.Checked = True
+                    CheckBoxDigiSQLFree.Checked = True
                 End If
 
                 Adr = &H18B

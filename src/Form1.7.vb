@@ -172,12 +172,12 @@ Partial Public Class Form1
             k = 47
             ' If neither button is checked, the byte keeps the 0 from the clearing loop. The same
             ' holds for the other radio pairs below.
-            If RadioButton6.Checked = True Then EEPROM(k) = 0
-            If RadioButton7.Checked = True Then EEPROM(k) = 1
+            If RBGenISIPPolling.Checked = True Then EEPROM(k) = 0
+            If RBGenISIPServerA.Checked = True Then EEPROM(k) = 1
 
 
             k = 48
-            If CheckBox15.Checked = True Then EEPROM(k) = 1 Else EEPROM(k) = 0
+            If CheckBoxGenISIPRestart.Checked = True Then EEPROM(k) = 1 Else EEPROM(k) = 0
 
             k = 49
             EEPROM(k) = 0
@@ -588,7 +588,7 @@ Partial Public Class Form1
 
             '//счетчик
             k = 394
-            If CheckBox2.Checked = True Then
+            If CheckBoxDigiSQLFree.Checked = True Then
                 EEPROM(k) = 1
             Else
                 EEPROM(k) = 0

@@ -21,7 +21,7 @@ Partial Class Form1
         Me.ButMonClear = New System.Windows.Forms.Button()
         Me.RTBMon = New System.Windows.Forms.RichTextBox()
         Me.TabPageDigi = New System.Windows.Forms.TabPage()
-        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxDigiSQLFree = New System.Windows.Forms.CheckBox()
         Me.GBDigiLCD = New System.Windows.Forms.GroupBox()
         Me.CheckBoxDigiLCD = New System.Windows.Forms.CheckBox()
         Me.GBDigi = New System.Windows.Forms.GroupBox()
@@ -111,9 +111,9 @@ Partial Class Form1
         Me.TBGenISIPA4 = New System.Windows.Forms.TextBox()
         Me.TBGenISIPA3 = New System.Windows.Forms.TextBox()
         Me.TBGenISIPA1 = New System.Windows.Forms.TextBox()
-        Me.CheckBox15 = New System.Windows.Forms.CheckBox()
-        Me.RadioButton7 = New System.Windows.Forms.RadioButton()
-        Me.RadioButton6 = New System.Windows.Forms.RadioButton()
+        Me.CheckBoxGenISIPRestart = New System.Windows.Forms.CheckBox()
+        Me.RBGenISIPServerA = New System.Windows.Forms.RadioButton()
+        Me.RBGenISIPPolling = New System.Windows.Forms.RadioButton()
         Me.LabelGenISIPC = New System.Windows.Forms.Label()
         Me.LabelGenISIPB = New System.Windows.Forms.Label()
         Me.TBGenISIPA2 = New System.Windows.Forms.TextBox()
@@ -402,7 +402,7 @@ Partial Class Form1
         '
         'TabPageDigi
         '
-        Me.TabPageDigi.Controls.Add(Me.CheckBox2)
+        Me.TabPageDigi.Controls.Add(Me.CheckBoxDigiSQLFree)
         Me.TabPageDigi.Controls.Add(Me.GBDigiLCD)
         Me.TabPageDigi.Controls.Add(Me.GBDigi)
         Me.TabPageDigi.Location = New System.Drawing.Point(4, 24)
@@ -414,18 +414,18 @@ Partial Class Form1
         Me.TabPageDigi.Text = "DigiPeater"
         Me.TabPageDigi.UseVisualStyleBackColor = True
         '
-        'CheckBox2
+        'CheckBoxDigiSQLFree
         '
-        Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.ForeColor = System.Drawing.Color.Red
-        Me.CheckBox2.Location = New System.Drawing.Point(688, 372)
-        Me.CheckBox2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(137, 19)
-        Me.CheckBox2.TabIndex = 5
-        Me.CheckBox2.Text = "SQL free (hardware)"
-        Me.CheckBox2.UseVisualStyleBackColor = True
-        Me.CheckBox2.Visible = False
+        Me.CheckBoxDigiSQLFree.AutoSize = True
+        Me.CheckBoxDigiSQLFree.ForeColor = System.Drawing.Color.Red
+        Me.CheckBoxDigiSQLFree.Location = New System.Drawing.Point(688, 372)
+        Me.CheckBoxDigiSQLFree.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.CheckBoxDigiSQLFree.Name = "CheckBoxDigiSQLFree"
+        Me.CheckBoxDigiSQLFree.Size = New System.Drawing.Size(137, 19)
+        Me.CheckBoxDigiSQLFree.TabIndex = 5
+        Me.CheckBoxDigiSQLFree.Text = "SQL free (hardware)"
+        Me.CheckBoxDigiSQLFree.UseVisualStyleBackColor = True
+        Me.CheckBoxDigiSQLFree.Visible = False
         '
         'GBDigiLCD
         '
@@ -1254,9 +1254,9 @@ Partial Class Form1
         Me.GBGenISIP.Controls.Add(Me.TBGenISIPA4)
         Me.GBGenISIP.Controls.Add(Me.TBGenISIPA3)
         Me.GBGenISIP.Controls.Add(Me.TBGenISIPA1)
-        Me.GBGenISIP.Controls.Add(Me.CheckBox15)
-        Me.GBGenISIP.Controls.Add(Me.RadioButton7)
-        Me.GBGenISIP.Controls.Add(Me.RadioButton6)
+        Me.GBGenISIP.Controls.Add(Me.CheckBoxGenISIPRestart)
+        Me.GBGenISIP.Controls.Add(Me.RBGenISIPServerA)
+        Me.GBGenISIP.Controls.Add(Me.RBGenISIPPolling)
         Me.GBGenISIP.Controls.Add(Me.LabelGenISIPC)
         Me.GBGenISIP.Controls.Add(Me.LabelGenISIPB)
         Me.GBGenISIP.Controls.Add(Me.TBGenISIPA2)
@@ -1369,40 +1369,40 @@ Partial Class Form1
         Me.TBGenISIPA1.Size = New System.Drawing.Size(34, 21)
         Me.TBGenISIPA1.TabIndex = 17
         '
-        'CheckBox15
+        'CheckBoxGenISIPRestart
         '
-        Me.CheckBox15.AutoSize = True
-        Me.CheckBox15.Location = New System.Drawing.Point(342, 78)
-        Me.CheckBox15.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.CheckBox15.Name = "CheckBox15"
-        Me.CheckBox15.Size = New System.Drawing.Size(237, 19)
-        Me.CheckBox15.TabIndex = 31
-        Me.CheckBox15.Text = "Restart after connection overtime twice"
-        Me.CheckBox15.UseVisualStyleBackColor = True
+        Me.CheckBoxGenISIPRestart.AutoSize = True
+        Me.CheckBoxGenISIPRestart.Location = New System.Drawing.Point(342, 78)
+        Me.CheckBoxGenISIPRestart.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.CheckBoxGenISIPRestart.Name = "CheckBoxGenISIPRestart"
+        Me.CheckBoxGenISIPRestart.Size = New System.Drawing.Size(237, 19)
+        Me.CheckBoxGenISIPRestart.TabIndex = 31
+        Me.CheckBoxGenISIPRestart.Text = "Restart after connection overtime twice"
+        Me.CheckBoxGenISIPRestart.UseVisualStyleBackColor = True
         '
-        'RadioButton7
+        'RBGenISIPServerA
         '
-        Me.RadioButton7.AutoSize = True
-        Me.RadioButton7.Location = New System.Drawing.Point(125, 76)
-        Me.RadioButton7.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.RadioButton7.Name = "RadioButton7"
-        Me.RadioButton7.Size = New System.Drawing.Size(134, 19)
-        Me.RadioButton7.TabIndex = 30
-        Me.RadioButton7.TabStop = True
-        Me.RadioButton7.Text = "Always use Server A"
-        Me.RadioButton7.UseVisualStyleBackColor = True
+        Me.RBGenISIPServerA.AutoSize = True
+        Me.RBGenISIPServerA.Location = New System.Drawing.Point(125, 76)
+        Me.RBGenISIPServerA.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.RBGenISIPServerA.Name = "RBGenISIPServerA"
+        Me.RBGenISIPServerA.Size = New System.Drawing.Size(134, 19)
+        Me.RBGenISIPServerA.TabIndex = 30
+        Me.RBGenISIPServerA.TabStop = True
+        Me.RBGenISIPServerA.Text = "Always use Server A"
+        Me.RBGenISIPServerA.UseVisualStyleBackColor = True
         '
-        'RadioButton6
+        'RBGenISIPPolling
         '
-        Me.RadioButton6.AutoSize = True
-        Me.RadioButton6.Location = New System.Drawing.Point(22, 76)
-        Me.RadioButton6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.RadioButton6.Name = "RadioButton6"
-        Me.RadioButton6.Size = New System.Drawing.Size(63, 19)
-        Me.RadioButton6.TabIndex = 29
-        Me.RadioButton6.TabStop = True
-        Me.RadioButton6.Text = "Polling"
-        Me.RadioButton6.UseVisualStyleBackColor = True
+        Me.RBGenISIPPolling.AutoSize = True
+        Me.RBGenISIPPolling.Location = New System.Drawing.Point(22, 76)
+        Me.RBGenISIPPolling.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.RBGenISIPPolling.Name = "RBGenISIPPolling"
+        Me.RBGenISIPPolling.Size = New System.Drawing.Size(63, 19)
+        Me.RBGenISIPPolling.TabIndex = 29
+        Me.RBGenISIPPolling.TabStop = True
+        Me.RBGenISIPPolling.Text = "Polling"
+        Me.RBGenISIPPolling.UseVisualStyleBackColor = True
         '
         'LabelGenISIPC
         '

@@ -60,7 +60,7 @@ Partial Public Class Form1
     Friend WithEvents Label87 As System.Windows.Forms.Label
     Friend WithEvents ButBeaconRF As System.Windows.Forms.Button
     Friend WithEvents ButMonClear As System.Windows.Forms.Button
-    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxDigiSQLFree As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBoxMonData As System.Windows.Forms.CheckBox
     Friend WithEvents GBGenPTT As System.Windows.Forms.GroupBox
     Friend WithEvents CBGenPTTSkip As System.Windows.Forms.ComboBox
