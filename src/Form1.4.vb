@@ -162,7 +162,7 @@ Partial Public Class Form1
 
             ' The state is checked first because Winsock SendData raises an error on a socket that
             ' is not connected rather than queuing the data.
-            If GW1000Wsk.CtlState = 7 Then 'Connection State must be 7 - Connevcted to perfrom read of iGate.
+            If GW1000Wsk.CtlState = MSWinsockLib.StateConstants.sckConnected Then
                 Cursor = Cursors.WaitCursor
                 ' The password is appended with no separator or terminator. With "abc" in TBPass
                 ' the gateway receives "#HELLOabc", and an empty box sends just "#HELLO".
@@ -196,7 +196,7 @@ Partial Public Class Form1
 
             ' Only a socket in the connected state gets the greeting. Any other state shows the
             ' not-available message instead.
-            If GW1000Wsk.CtlState = 7 Then ' ConnectionState
+            If GW1000Wsk.CtlState = MSWinsockLib.StateConstants.sckConnected Then
                 ' The button label is changed only once the connected state is confirmed, so it
                 ' never reads "Disconnect" for a socket that is not connected.
                 ButConnect.Text = "Disconnect" 'amend button text to "Disconnect"
