@@ -200,11 +200,9 @@ Partial Public Class Form1
                 ' The button label is changed only once the connected state is confirmed, so it
                 ' never reads "Disconnect" for a socket that is not connected.
                 ButConnect.Text = "Disconnect" 'amend button text to "Disconnect"
-                Dim Message As String
                 ' The same greeting as the Read button, so both paths get the same first response
                 ' from the gateway.
-                Message = "#HELLO" & TBPass.Text
-                GW1000Wsk.SendData(Message)
+                GW1000Wsk.SendData("#HELLO" & TBPass.Text)
             Else
                 MsgBox(MESSAGE_NET_NA)
                 Cursor = Cursors.Default

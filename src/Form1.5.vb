@@ -13,7 +13,7 @@ Partial Public Class Form1
         Dim FindWord, FindLetter As String
         Dim NewWord As String
         Try
-            Dim i, c As Integer
+            Dim i As Integer
             Dim RxDataCount As Integer
             Dim Adr As Integer
             Dim SDegree, SMinute, SSecond As String
@@ -64,10 +64,7 @@ Partial Public Class Form1
                 For i = 0 To RxDataCount - 1
                     STATUS(i) = RX(Adr)
                     Adr += 1
-                    ' Val turns the byte into its number and Chr turns that back into a character,
-                    ' building the status as text.
-                    c = Val(STATUS(i))
-                    STATUS_TXT += Chr(c)
+                    STATUS_TXT += Chr(STATUS(i))
                 Next i
 
                 'zapisanie do pol do wpisania
@@ -205,10 +202,7 @@ Partial Public Class Form1
                 TBBeaconRF.Text = EEPROM(Adr + 2) * 256 + EEPROM(Adr + 3)
 
                 Adr = &H85
-                ' FindWord holds the byte as a string. The comparison with 0 converts it back to a
-                ' number.
-                FindWord = EEPROM(Adr)
-                If FindWord = 0 Then
+                If EEPROM(Adr) = 0 Then
                     CheckBoxBeaconVoltage.Checked = False
                 Else
                     CheckBoxBeaconVoltage.Checked = True
@@ -307,16 +301,14 @@ Partial Public Class Form1
                 TBWXRF.Text = EEPROM(Adr + 2) * 256 + EEPROM(Adr + 3)
 
                 Adr = &H105
-                FindWord = EEPROM(Adr)
-                If FindWord = 0 Then
+                If EEPROM(Adr) = 0 Then
                     CheckBoxWXVoltage.Checked = False
                 Else
                     CheckBoxWXVoltage.Checked = True
                 End If
 
                 Adr = &H10B
-                FindWord = EEPROM(Adr)
-                If FindWord = 0 Then
+                If EEPROM(Adr) = 0 Then
                     CheckBoxWXLCD.Checked = False
                 Else
                     CheckBoxWXLCD.Checked = True
@@ -421,8 +413,7 @@ Partial Public Class Form1
                 Next Adr
 
                 Adr = &H187
-                FindWord = EEPROM(Adr)
-                If FindWord = 0 Then
+                If EEPROM(Adr) = 0 Then
                     CheckBoxDigiGW.Checked = False
                 Else
                     CheckBoxDigiGW.Checked = True
@@ -432,24 +423,21 @@ Partial Public Class Form1
                 CBDigiTXWait.SelectedIndex = EEPROM(Adr)
 
                 Adr = &H189
-                FindWord = EEPROM(Adr)
-                If FindWord = 0 Then
+                If EEPROM(Adr) = 0 Then
                     CheckBoxDigiTXFree.Checked = False
                 Else
                     CheckBoxDigiTXFree.Checked = True
                 End If
 
                 Adr = &H18A
-                FindWord = EEPROM(Adr)
-                If FindWord = 0 Then
+                If EEPROM(Adr) = 0 Then
                     CheckBoxDigiSQLFree.Checked = False
                 Else
                     CheckBoxDigiSQLFree.Checked = True
                 End If
 
                 Adr = &H18B
-                FindWord = EEPROM(Adr)
-                If FindWord = 0 Then
+                If EEPROM(Adr) = 0 Then
                     CheckBoxDigiLCD.Checked = False
                 Else
                     CheckBoxDigiLCD.Checked = True
@@ -457,9 +445,8 @@ Partial Public Class Form1
 
                 'zaznaczenie RB czy włączony LCD
                 Adr = &H33
-                FindWord = EEPROM(Adr)
                 ' Only 0 and 1 are handled. Any other byte leaves both radio buttons as they were.
-                Select Case FindWord
+                Select Case EEPROM(Adr)
                     Case 0
                         RBGenLCDOff.Checked = True
                     Case 1
@@ -468,8 +455,7 @@ Partial Public Class Form1
 
                 'zaznaczenie RB Kiss czy Nmea
                 Adr = &H184
-                FindWord = EEPROM(Adr)
-                Select Case FindWord
+                Select Case EEPROM(Adr)
                     Case 0
                         RBDataKISS.Checked = True
                     Case 1
@@ -478,8 +464,7 @@ Partial Public Class Form1
 
                 'zaznaczenie RB czy włączony alarm
                 Adr = &H18F
-                FindWord = EEPROM(Adr)
-                Select Case FindWord
+                Select Case EEPROM(Adr)
                     Case 0
                         RBAlarmOff.Checked = True
                     Case 1
@@ -636,7 +621,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
             ' Fields filled before the failure keep their new values.
-            MsgBox("Parameter is incorrect, please rewrite in" + vbCrLf + " Address: 0x" & Hex(Val(ByteHi)))
+            MsgBox("Parameter is incorrect, please rewrite in" + vbCrLf + " Address: 0x" & Hex(ByteHi))
         End Try
 
     End Sub

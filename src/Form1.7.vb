@@ -42,8 +42,6 @@ Partial Public Class Form1
                 EEPROM(k) = 0
             Next
 
-            [CStr] = TBGenCallsign.Text
-
             k = 0
             a = TBGenCallsign.Text.Length
 
@@ -51,7 +49,7 @@ Partial Public Class Form1
             ' 0. Byte 6 is never written.
             If (a > 0) And (a <= 6) Then
                 For b = 1 To a
-                    EEPROM(k) = Asc(Mid([CStr], b, 1))
+                    EEPROM(k) = Asc(Mid(TBGenCallsign.Text, b, 1))
                     k = k + 1
 
                 Next
@@ -184,14 +182,13 @@ Partial Public Class Form1
 
             'RFFilter
             'Приходящая пакеты в RF
-            Mstr = TBGenFilter.Text
             ' The filter text starts at 64 with no length limit. The beacon interval at 128 is
             ' written afterwards and replaces anything that reaches it.
             k = 64
-            a = Len(Mstr)
+            a = Len(TBGenFilter.Text)
             If a > 0 Then
                 For b = 1 To a
-                    EEPROM(k) = Asc(Mid(Mstr, b, 1))
+                    EEPROM(k) = Asc(Mid(TBGenFilter.Text, b, 1))
                     k = k + 1
                 Next
             End If
