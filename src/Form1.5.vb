@@ -9,8 +9,8 @@ Partial Public Class Form1
     ''' Catch.
     ''' </summary>
     Private Sub GW1000Wsk_DataArrival(ByVal sender As System.Object, ByVal e As AxMSWinsockLib.DMSWinsockControlEvents_DataArrivalEvent) Handles GW1000Wsk.DataArrival
-        Dim ByteHi, ByteLo As Integer
-        Dim FindWord, FindLetter As String
+        Dim ByteHi, LineStart As Integer
+        Dim FindWord, DegreesMinutes As String
         Dim NewWord As String
         Try
             Dim i As Integer
@@ -229,18 +229,18 @@ Partial Public Class Form1
                 Next Adr
                 Adr = InStr(FindWord, ".")
                 If Adr > 1 Then
-                    FindLetter = Mid(FindWord, 1, Adr - 1)
+                    DegreesMinutes = Mid(FindWord, 1, Adr - 1)
                     NewWord = Mid(FindWord, Adr + 1)
                     ' At least two characters must follow the dot. Fewer raises into the Catch,
                     ' and the later fields stay unfilled. With no third, the hemisphere is blank.
                     SSecond = NewWord.Substring(0, 2)
-                    If FindLetter.Length > 3 Then
-                        SDegree = FindLetter.Substring(0, 2)
-                        SMinute = FindLetter.Substring(2)
+                    If DegreesMinutes.Length > 3 Then
+                        SDegree = DegreesMinutes.Substring(0, 2)
+                        SMinute = DegreesMinutes.Substring(2)
                     Else
-                        If FindLetter.Length > 2 Then
-                            SDegree = FindLetter.Substring(0, 1)
-                            SMinute = FindLetter.Substring(1)
+                        If DegreesMinutes.Length > 2 Then
+                            SDegree = DegreesMinutes.Substring(0, 1)
+                            SMinute = DegreesMinutes.Substring(1)
                         End If
                     End If
                     CBBeaconLat.Text = Mid(NewWord, 3, 1)
@@ -261,20 +261,20 @@ Partial Public Class Form1
                 Next Adr
                 Adr = InStr(FindWord, ".")
                 If Adr > 1 Then
-                    FindLetter = Mid(FindWord, 1, Adr - 1)
+                    DegreesMinutes = Mid(FindWord, 1, Adr - 1)
                     NewWord = Mid(FindWord, Adr + 1)
                     SSecond = NewWord.Substring(0, 2)
-                    If FindLetter.Length > 4 Then
-                        SDegree = FindLetter.Substring(0, 3)
-                        SMinute = FindLetter.Substring(3)
+                    If DegreesMinutes.Length > 4 Then
+                        SDegree = DegreesMinutes.Substring(0, 3)
+                        SMinute = DegreesMinutes.Substring(3)
                     Else
-                        If FindLetter.Length > 3 Then
-                            SDegree = FindLetter.Substring(0, 2)
-                            SMinute = FindLetter.Substring(2)
+                        If DegreesMinutes.Length > 3 Then
+                            SDegree = DegreesMinutes.Substring(0, 2)
+                            SMinute = DegreesMinutes.Substring(2)
                         Else
-                            If FindLetter.Length > 2 Then
-                                SDegree = FindLetter.Substring(0, 1)
-                                SMinute = FindLetter.Substring(1)
+                            If DegreesMinutes.Length > 2 Then
+                                SDegree = DegreesMinutes.Substring(0, 1)
+                                SMinute = DegreesMinutes.Substring(1)
                             End If
                         End If
                     End If
@@ -327,16 +327,16 @@ Partial Public Class Form1
                 Next Adr
                 Adr = InStr(FindWord, ".")
                 If Adr > 1 Then
-                    FindLetter = Mid(FindWord, 1, Adr - 1)
+                    DegreesMinutes = Mid(FindWord, 1, Adr - 1)
                     NewWord = Mid(FindWord, Adr + 1)
                     SSecond = NewWord.Substring(0, 2)
-                    If FindLetter.Length > 3 Then
-                        SDegree = FindLetter.Substring(0, 2)
-                        SMinute = FindLetter.Substring(2)
+                    If DegreesMinutes.Length > 3 Then
+                        SDegree = DegreesMinutes.Substring(0, 2)
+                        SMinute = DegreesMinutes.Substring(2)
                     Else
-                        If FindLetter.Length > 2 Then
-                            SDegree = FindLetter.Substring(0, 1)
-                            SMinute = FindLetter.Substring(1)
+                        If DegreesMinutes.Length > 2 Then
+                            SDegree = DegreesMinutes.Substring(0, 1)
+                            SMinute = DegreesMinutes.Substring(1)
                         End If
                     End If
                     CBWXLat.Text = Mid(NewWord, 3, 1)
@@ -358,20 +358,20 @@ Partial Public Class Form1
                 Next Adr
                 Adr = InStr(FindWord, ".")
                 If Adr > 1 Then
-                    FindLetter = Mid(FindWord, 1, Adr - 1)
+                    DegreesMinutes = Mid(FindWord, 1, Adr - 1)
                     NewWord = Mid(FindWord, Adr + 1)
                     SSecond = NewWord.Substring(0, 2)
-                    If FindLetter.Length > 4 Then
-                        SDegree = FindLetter.Substring(0, 3)
-                        SMinute = FindLetter.Substring(3)
+                    If DegreesMinutes.Length > 4 Then
+                        SDegree = DegreesMinutes.Substring(0, 3)
+                        SMinute = DegreesMinutes.Substring(3)
                     Else
-                        If FindLetter.Length > 3 Then
-                            SDegree = FindLetter.Substring(0, 2)
-                            SMinute = FindLetter.Substring(2)
+                        If DegreesMinutes.Length > 3 Then
+                            SDegree = DegreesMinutes.Substring(0, 2)
+                            SMinute = DegreesMinutes.Substring(2)
                         Else
-                            If FindLetter.Length > 2 Then
-                                SDegree = FindLetter.Substring(0, 1)
-                                SMinute = FindLetter.Substring(1)
+                            If DegreesMinutes.Length > 2 Then
+                                SDegree = DegreesMinutes.Substring(0, 1)
+                                SMinute = DegreesMinutes.Substring(1)
                             End If
                         End If
                     End If
@@ -502,26 +502,26 @@ Partial Public Class Form1
                 'ZCZYTANIE STATUSU STATUS_TXT
 
                 'wersja firmy
-                ByteLo = 1
+                LineStart = 1
                 ' The status text is CRLF-terminated lines in a fixed order: firmware, server,
                 ' port, login state, weather, voltage. A missing CRLF makes InStr return 0, so Mid
-                ' gets a negative length and raises. ByteLo = Adr + 2 skips the CR and LF.
-                Adr = InStr(ByteLo, STATUS_TXT, vbCrLf)
-                LabStatusFWVal.Text = Mid(STATUS_TXT, ByteLo, Adr - ByteLo)
+                ' gets a negative length and raises. LineStart = Adr + 2 skips the CR and LF.
+                Adr = InStr(LineStart, STATUS_TXT, vbCrLf)
+                LabStatusFWVal.Text = Mid(STATUS_TXT, LineStart, Adr - LineStart)
 
                 'porty sieciowe
-                ByteLo = Adr + 2
-                Adr = InStr(ByteLo, STATUS_TXT, vbCrLf)
-                LabStatusNetServerVal.Text = Mid(STATUS_TXT, ByteLo, Adr - ByteLo)
+                LineStart = Adr + 2
+                Adr = InStr(LineStart, STATUS_TXT, vbCrLf)
+                LabStatusNetServerVal.Text = Mid(STATUS_TXT, LineStart, Adr - LineStart)
 
-                ByteLo = Adr + 2
-                Adr = InStr(ByteLo, STATUS_TXT, vbCrLf)
-                LabStatusNetPortVal.Text = Mid(STATUS_TXT, ByteLo, Adr - ByteLo)
+                LineStart = Adr + 2
+                Adr = InStr(LineStart, STATUS_TXT, vbCrLf)
+                LabStatusNetPortVal.Text = Mid(STATUS_TXT, LineStart, Adr - LineStart)
 
                 'status zalogowania do serwera
-                ByteLo = Adr + 2
-                Adr = InStr(ByteLo, STATUS_TXT, vbCrLf)
-                LabStatusNetStatVal1.Text = Mid(STATUS_TXT, ByteLo, Adr - ByteLo)
+                LineStart = Adr + 2
+                Adr = InStr(LineStart, STATUS_TXT, vbCrLf)
+                LabStatusNetStatVal1.Text = Mid(STATUS_TXT, LineStart, Adr - LineStart)
                 FindWord = LabStatusNetStatVal1.Text
                 ' Only a login state of "5" counts as logged on.
                 If FindWord = "5" Then
@@ -531,9 +531,9 @@ Partial Public Class Form1
                 End If
 
                 'pogodynka
-                ByteLo = Adr + 2
-                Adr = InStr(ByteLo, STATUS_TXT, vbCrLf)
-                WX_TXT = Mid(STATUS_TXT, ByteLo, Adr - ByteLo)
+                LineStart = Adr + 2
+                Adr = InStr(LineStart, STATUS_TXT, vbCrLf)
+                WX_TXT = Mid(STATUS_TXT, LineStart, Adr - LineStart)
                 ' The weather line is fixed-width: direction at 2-4, speed at 6-8, gust at 10-12,
                 ' temperature at 14-16, rain 1h at 18-20, rain 24h at 22-24, humidity at 26-27 and
                 ' pressure at 29-32. "..." in the direction means no readings.
@@ -574,9 +574,9 @@ Partial Public Class Form1
                 End If
 
                 'napięcie
-                ByteLo = Adr + 2
-                Adr = InStr(ByteLo, STATUS_TXT, vbCrLf)
-                LabStatusVolVal.Text = Mid(STATUS_TXT, ByteLo, Adr - ByteLo)
+                LineStart = Adr + 2
+                Adr = InStr(LineStart, STATUS_TXT, vbCrLf)
+                LabStatusVolVal.Text = Mid(STATUS_TXT, LineStart, Adr - LineStart)
 
                 ' Read and Write are enabled and the passcode kept only after the whole packet
                 ' parsed without an exception.

@@ -6,7 +6,7 @@ Partial Public Class Form1
 
 
         Dim k As Integer
-        Dim Mstr, [CStr] As String
+        Dim HexDump, Coordinate As String
         Dim a, b As Integer
 
         Try
@@ -235,7 +235,7 @@ Partial Public Class Form1
             EEPROM(k) = Asc(TBBeaconSym.Text)
 
             'Координаты
-            [CStr] = ""
+            Coordinate = ""
             ' Only upper bounds are checked. Leaving here sends nothing; the partly filled image
             ' is cleared again on the next press.
             If Val(TBBeaconLatDeg.Text) > 90 Then
@@ -255,40 +255,40 @@ Partial Public Class Form1
 
 
             If Len(TBBeaconLatDeg.Text) = 1 Then
-                [CStr] = [CStr] & "0" & TBBeaconLatDeg.Text
+                Coordinate = Coordinate & "0" & TBBeaconLatDeg.Text
             Else
-                [CStr] = [CStr] & TBBeaconLatDeg.Text
+                Coordinate = Coordinate & TBBeaconLatDeg.Text
             End If
 
 
             If Len(TBBeaconLatMin.Text) = 1 Then
-                [CStr] = [CStr] & "0" & TBBeaconLatMin.Text
+                Coordinate = Coordinate & "0" & TBBeaconLatMin.Text
             Else
-                [CStr] = [CStr] & TBBeaconLatMin.Text
+                Coordinate = Coordinate & TBBeaconLatMin.Text
             End If
 
-            [CStr] = [CStr] & "."
+            Coordinate = Coordinate & "."
 
             If Len(TBBeaconLatSec.Text) = 1 Then
-                [CStr] = [CStr] & "0" & TBBeaconLatSec.Text
+                Coordinate = Coordinate & "0" & TBBeaconLatSec.Text
             Else
-                [CStr] = [CStr] & TBBeaconLatSec.Text
+                Coordinate = Coordinate & TBBeaconLatSec.Text
             End If
 
-            [CStr] = [CStr] & CBBeaconLat.Text
+            Coordinate = Coordinate & CBBeaconLat.Text
 
             ' Latitude text is DDMM.SS plus the hemisphere text. For example 5, 7, 3 and "N" give
             ' "0507.03N", 8 bytes at 144..151. Entries of two or more digits are copied unpadded
             ' and uncut.
-            a = Len([CStr])
+            a = Len(Coordinate)
             k = 144
             For b = 1 To a
-                EEPROM(k) = Asc(Mid([CStr], b, 1))
+                EEPROM(k) = Asc(Mid(Coordinate, b, 1))
                 k = k + 1
             Next
 
             '//Долгота
-            [CStr] = ""
+            Coordinate = ""
 
 
             If Val(TBBeaconLonDeg.Text) > 180 Then
@@ -306,34 +306,34 @@ Partial Public Class Form1
                 Exit Sub
             End If
 
-            If Len(TBBeaconLonDeg.Text) = 1 Then [CStr] = [CStr] & "00" & TBBeaconLonDeg.Text
-            If Len(TBBeaconLonDeg.Text) = 2 Then [CStr] = [CStr] & "0" & TBBeaconLonDeg.Text
-            If Len(TBBeaconLonDeg.Text) = 3 Then [CStr] = [CStr] & TBBeaconLonDeg.Text
+            If Len(TBBeaconLonDeg.Text) = 1 Then Coordinate = Coordinate & "00" & TBBeaconLonDeg.Text
+            If Len(TBBeaconLonDeg.Text) = 2 Then Coordinate = Coordinate & "0" & TBBeaconLonDeg.Text
+            If Len(TBBeaconLonDeg.Text) = 3 Then Coordinate = Coordinate & TBBeaconLonDeg.Text
 
 
             If Len(TBBeaconLonMin.Text) = 1 Then
-                [CStr] = [CStr] & "0" & TBBeaconLonMin.Text
-            Else : [CStr] = [CStr] & TBBeaconLonMin.Text
+                Coordinate = Coordinate & "0" & TBBeaconLonMin.Text
+            Else : Coordinate = Coordinate & TBBeaconLonMin.Text
 
             End If
 
-            [CStr] = [CStr] & "."
+            Coordinate = Coordinate & "."
 
             If Len(TBBeaconLonSec.Text) = 1 Then
-                [CStr] = [CStr] & "0" & TBBeaconLonSec.Text
+                Coordinate = Coordinate & "0" & TBBeaconLonSec.Text
             Else
 
-                [CStr] = [CStr] & TBBeaconLonSec.Text
+                Coordinate = Coordinate & TBBeaconLonSec.Text
 
             End If
 
             ' Longitude uses three degree digits. For example 37, 5, 12 and "E" give "03705.12E",
             ' 9 bytes at 160..168.
-            [CStr] = [CStr] & CBBeaconLon.Text
-            a = Len([CStr])
+            Coordinate = Coordinate & CBBeaconLon.Text
+            a = Len(Coordinate)
             k = 160
             For b = 1 To a
-                EEPROM(k) = Asc(Mid([CStr], b, 1))
+                EEPROM(k) = Asc(Mid(Coordinate, b, 1))
                 k = k + 1
 
             Next
@@ -403,7 +403,7 @@ Partial Public Class Form1
 
 
             'Координаты
-            [CStr] = ""
+            Coordinate = ""
 
 
             If Val(TBWXLatDeg.Text) > 90 Then
@@ -422,40 +422,40 @@ Partial Public Class Form1
             End If
 
             If Len(TBWXLatDeg.Text) = 1 Then
-                [CStr] = [CStr] & "0" & TBWXLatDeg.Text
+                Coordinate = Coordinate & "0" & TBWXLatDeg.Text
             Else
-                [CStr] = [CStr] & TBWXLatDeg.Text
+                Coordinate = Coordinate & TBWXLatDeg.Text
             End If
 
             If Len(TBWXLatMin.Text) = 1 Then
 
-                [CStr] = [CStr] & "0" & TBWXLatMin.Text
+                Coordinate = Coordinate & "0" & TBWXLatMin.Text
             Else
-                [CStr] = [CStr] & TBWXLatMin.Text
+                Coordinate = Coordinate & TBWXLatMin.Text
 
             End If
 
-            [CStr] = [CStr] & "."
+            Coordinate = Coordinate & "."
 
             If Len(TBWXLatSec.Text) = 1 Then
-                [CStr] = [CStr] & "0" & TBWXLatSec.Text
+                Coordinate = Coordinate & "0" & TBWXLatSec.Text
             Else
-                [CStr] = [CStr] & TBWXLatSec.Text
+                Coordinate = Coordinate & TBWXLatSec.Text
 
             End If
 
-            [CStr] = [CStr] & CBWXLat.Text
+            Coordinate = Coordinate & CBWXLat.Text
 
-            a = Len([CStr])
+            a = Len(Coordinate)
             k = 272
             For b = 1 To a
-                EEPROM(k) = Asc(Mid([CStr], b, 1))
+                EEPROM(k) = Asc(Mid(Coordinate, b, 1))
                 k = k + 1
 
             Next
 
             '//Долгота
-            [CStr] = ""
+            Coordinate = ""
 
             If Val(TBWXLonDeg.Text) > 180 Then
                 MsgBox(MESSAGE_WRONG_COORNIATE)
@@ -472,32 +472,32 @@ Partial Public Class Form1
                 Exit Sub
             End If
 
-            If Len(TBWXLonDeg.Text) = 1 Then [CStr] = [CStr] & "00" & TBWXLonDeg.Text
-            If Len(TBWXLonDeg.Text) = 2 Then [CStr] = [CStr] & "0" & TBWXLonDeg.Text
-            If Len(TBWXLonDeg.Text) = 3 Then [CStr] = [CStr] & TBWXLonDeg.Text
+            If Len(TBWXLonDeg.Text) = 1 Then Coordinate = Coordinate & "00" & TBWXLonDeg.Text
+            If Len(TBWXLonDeg.Text) = 2 Then Coordinate = Coordinate & "0" & TBWXLonDeg.Text
+            If Len(TBWXLonDeg.Text) = 3 Then Coordinate = Coordinate & TBWXLonDeg.Text
 
             If Len(TBWXLonMin.Text) = 1 Then
-                [CStr] = [CStr] & "0" & TBWXLonMin.Text
+                Coordinate = Coordinate & "0" & TBWXLonMin.Text
             Else
-                [CStr] = [CStr] & TBWXLonMin.Text
+                Coordinate = Coordinate & TBWXLonMin.Text
 
             End If
 
-            [CStr] = [CStr] & "."
+            Coordinate = Coordinate & "."
 
             If Len(TBWXLonSec.Text) = 1 Then
-                [CStr] = [CStr] & "0" & TBWXLonSec.Text
+                Coordinate = Coordinate & "0" & TBWXLonSec.Text
             Else
-                [CStr] = [CStr] & TBWXLonSec.Text
+                Coordinate = Coordinate & TBWXLonSec.Text
 
             End If
 
-            [CStr] = [CStr] & CBWXLon.Text
-            a = Len([CStr])
+            Coordinate = Coordinate & CBWXLon.Text
+            a = Len(Coordinate)
             k = 288
 
             For b = 1 To a
-                EEPROM(k) = Asc(Mid([CStr], b, 1))
+                EEPROM(k) = Asc(Mid(Coordinate, b, 1))
                 k = k + 1
 
             Next
@@ -727,21 +727,21 @@ Partial Public Class Form1
             Next
 
 
-            Mstr = ""
+            HexDump = ""
             ' Hex dump of the image: a line break every 16 bytes, an extra one every 128, and each
             ' byte as two digits, e.g. 10 as "0A ".
             For k = 0 To 511
 
-                If (k Mod 16) = 0 Then Mstr = Mstr & vbCrLf
+                If (k Mod 16) = 0 Then HexDump = HexDump & vbCrLf
 
-                If (k Mod 128) = 0 Then Mstr = Mstr & vbCrLf
+                If (k Mod 128) = 0 Then HexDump = HexDump & vbCrLf
 
                 a = EEPROM(k)
                 If a > 15 Then
-                    Mstr = Mstr & Hex(a) & " "
+                    HexDump = HexDump & Hex(a) & " "
                 Else
 
-                    Mstr = Mstr & "0" & Hex(a) & " "
+                    HexDump = HexDump & "0" & Hex(a) & " "
 
                 End If
 
