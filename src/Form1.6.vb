@@ -56,7 +56,6 @@ Partial Public Class Form1
 
 
     Private Sub TBGenFilter_TextChanged(sender As Object, e As EventArgs) Handles TBGenFilter.TextChanged
-        ' Len counts characters and gives 0 for an empty box.
         LabGenCntVal.Text = Len(TBGenFilter.Text)
     End Sub
 

@@ -158,28 +158,14 @@ Partial Public Class Form1
     Friend WithEvents RBAlarmOn As System.Windows.Forms.RadioButton
     Friend WithEvents RBAlarmOff As System.Windows.Forms.RadioButton
 
-    ''' <summary>
-    ''' Dim at class level makes these fields Private to Form1. They are declared without bounds, so
-    ''' each array is Nothing until it is sized or assigned, and indexing one before that throws
-    ''' NullReferenceException. ReDim takes the upper bound, not the length: ReDim TX_BUF(63) gives
-    ''' 64 bytes, indices 0 to 63. ReDim without Preserve discards the old contents.
-    ''' </summary>
     Dim TX_BUF() As Byte
     Dim RX() As Byte
     ' True while RX holds the start of a "#HELLO" reply whose status lines are still to come.
     Dim RxPending As Boolean
     Dim STATUS() As Byte
 
-    ''' <summary>
-    ''' Byte holds only 0 to 255. With the default overflow checking, assigning a larger or negative
-    ''' value throws OverflowException instead of wrapping around.
-    ''' </summary>
     Dim PTTSignalLevel As Byte
 
-    ''' <summary>
-    ''' In VB.NET one As clause types every name in the list, so both names here are String, and
-    ''' each starts as Nothing. The same holds for every paired declaration below.
-    ''' </summary>
     Dim BeaconType1, BeaconType2 As String
     Dim BeaconClust1, BeaconClust2 As String
     Dim BeaconIcon1, BeaconIcon2 As String
@@ -188,15 +174,7 @@ Partial Public Class Form1
     Dim WXClust1, WXClust2 As String
     Dim WXIcon1, WXIcon2 As String
 
-    ''' <summary>
-    ''' Both start as Nothing. The = operator on strings treats Nothing as equal to an empty string,
-    ''' so it cannot tell an unset value from a blank one.
-    ''' </summary>
     Dim curPass, newPass As String
-    ''' <summary>
-    ''' This field is Nothing until set. The &amp; operator treats Nothing as an empty string, so
-    ''' appending to it never throws, but calling a String method on it does.
-    ''' </summary>
     Dim STATUS_TXT As String
     Dim WX_TXT As String
 
