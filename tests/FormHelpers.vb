@@ -33,7 +33,7 @@ Public Module FormHelpers
         Global.System.Text.Encoding.ASCII.GetBytes(text).CopyTo(image, at)
     End Sub
 
-    ' A settings image as a configured device holds it, in the layout that Form1.5.vb reads.
+    ' A settings image as a configured device holds it, in the layout that Form1.Receive.vb reads.
     Public Function Sample() As Byte()
         Dim image(511) As Byte
         Put(image, 0, "N0CALL") : image(7) = 10 : Put(image, 9, "12345")
